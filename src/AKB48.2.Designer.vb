@@ -1,0 +1,60 @@
+Partial Class AKB48
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents n4 As System.Windows.Forms.Button
+    Friend WithEvents n5 As System.Windows.Forms.Button
+    Friend WithEvents n6 As System.Windows.Forms.Button
+    Friend WithEvents n7 As System.Windows.Forms.Button
+    Friend WithEvents n8 As System.Windows.Forms.Button
+    Friend WithEvents n9 As System.Windows.Forms.Button
+    Friend WithEvents n10 As System.Windows.Forms.Button
+    Friend WithEvents n11 As System.Windows.Forms.Button
+    Friend WithEvents n12 As System.Windows.Forms.Button
+    Friend WithEvents n13 As System.Windows.Forms.Button
+    Friend WithEvents n14 As System.Windows.Forms.Button
+    Friend WithEvents n15 As System.Windows.Forms.Button
+    Friend WithEvents n16 As System.Windows.Forms.Button
+    Friend WithEvents n17 As System.Windows.Forms.Button
+    Friend WithEvents n18 As System.Windows.Forms.Button
+    Friend WithEvents n19 As System.Windows.Forms.Button
+    Friend WithEvents n20 As System.Windows.Forms.Button
+    Friend WithEvents n21 As System.Windows.Forms.Button
+    Friend WithEvents n22 As System.Windows.Forms.Button
+    Friend WithEvents n23 As System.Windows.Forms.Button
+    Friend WithEvents n24 As System.Windows.Forms.Button
+    Friend WithEvents n25 As System.Windows.Forms.Button
+    Friend WithEvents n26 As System.Windows.Forms.Button
+    Friend WithEvents n27 As System.Windows.Forms.Button
+    Friend WithEvents n28 As System.Windows.Forms.Button
+    Friend WithEvents n29 As System.Windows.Forms.Button
+    Friend WithEvents n30 As System.Windows.Forms.Button
+    Friend WithEvents n31 As System.Windows.Forms.Button
+    Friend WithEvents n32 As System.Windows.Forms.Button
+    Friend WithEvents n33 As System.Windows.Forms.Button
+    Friend WithEvents n34 As System.Windows.Forms.Button
+    Friend WithEvents n35 As System.Windows.Forms.Button
+    Friend WithEvents n36 As System.Windows.Forms.Button
+    Friend WithEvents n37 As System.Windows.Forms.Button
+    Friend WithEvents n38 As System.Windows.Forms.Button
+    Friend WithEvents n39 As System.Windows.Forms.Button
+    Friend WithEvents n40 As System.Windows.Forms.Button
+    Friend WithEvents n41 As System.Windows.Forms.Button
+    Friend WithEvents n42 As System.Windows.Forms.Button
+    Friend WithEvents n43 As System.Windows.Forms.Button
+    Friend WithEvents n44 As System.Windows.Forms.Button
+    Friend WithEvents n45 As System.Windows.Forms.Button
+    Friend WithEvents n46 As System.Windows.Forms.Button
+    Friend WithEvents n47 As System.Windows.Forms.Button
+    Friend WithEvents n48 As System.Windows.Forms.Button
+    Friend WithEvents n49 As System.Windows.Forms.Button
+    Friend WithEvents n50 As System.Windows.Forms.Button
+    Friend WithEvents n51 As System.Windows.Forms.Button
+    Friend WithEvents n52 As System.Windows.Forms.Button
+    Friend WithEvents n53 As System.Windows.Forms.Button
+    Friend WithEvents n54 As System.Windows.Forms.Button
+    Friend WithEvents n55 As System.Windows.Forms.Button
+    Friend WithEvents n56 As System.Windows.Forms.Button
+    Friend WithEvents n57 As System.Windows.Forms.Button
+    Friend WithEvents n58 As System.Windows.Forms.Button
+
+End Class

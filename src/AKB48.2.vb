@@ -1,0 +1,4 @@
+Partial Public Class AKB48
+    Inherits System.Windows.Forms.Form
+
+End Class
