@@ -2,7 +2,11 @@ Partial Public Class AKB48
     Inherits System.Windows.Forms.Form
 
     Private ReadOnly rnd As New Random
+    'ラウンド数
     Private round As Integer
+    'All-stars show: 写真を上げた距離と、表示したメンバーの数
+    Private up As Integer
+    Private showNo As Integer
 
     'スタート
     Private Sub st_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles st.Click
@@ -79,11 +83,88 @@ Partial Public Class AKB48
         keka1.Visible = True
         keka2.Visible = True
         keka3.Visible = True
+        If CInt(tokei.Text) >= CInt(mankei.Text) Then
+            ending1.Start()
+        End If
+    End Sub
+
+    'All-stars show: 写真を窓の中まで上げる
+    Private Sub ending1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ending1.Tick
+        endp1.Top -= 10
+        endp2.Top -= 10
+        endp3.Top -= 10
+        up += 10
+        If endp1.Bottom <= Me.ClientSize.Height Then
+            ending1.Stop()
+            ending2.Start()
+        End If
+    End Sub
+
+    'All-stars show: A, K, B の全員を順に表示
+    Private Sub ending2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ending2.Tick
+        showNo += 1
+        Dim name As String
+        If showNo <= 22 Then
+            name = "a" & showNo
+        ElseIf showNo <= 44 Then
+            name = "k" & (showNo - 22)
+        Else
+            name = "b" & (showNo - 44)
+        End If
+        sel1.Image = Me.Controls(name).BackgroundImage
+        If showNo = 67 Then
+            ending2.Stop()
+            showNo = 0
+            ending3.Start()
+        End If
+    End Sub
+
+    'All-stars show: 終わり
+    Private Sub ending3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ending3.Tick
+        ending3.Stop()
+        EndPicturesBack()
+    End Sub
+
+    'リセット
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
+        For Each t As Timer In components.Components
+            t.Stop()
+        Next
+        tokei.Text = 0
+        round = 0
+        rou1.Visible = False
+        rou2.Visible = False
+        rou3.Visible = False
+        rou4.Visible = False
+        suro2.Text = 2
+        suro1.Enabled = False
+        st.Visible = True
+        sto.Visible = False
+        erabu.Visible = False
+        keka1.Visible = False
+        keka2.Visible = False
+        keka3.Visible = False
+        NamesEnabled(False)
+        sel1.Image = Nothing
+        showNo = 0
+        EndPicturesBack()
+    End Sub
+
+    '読んでね
+    Private Sub yonde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yonde.Click
+        MessageBox.Show(setu.Text)
     End Sub
 
     Private Function Member(ByVal n As Integer) As PictureBox
         Return CType(Me.Controls("ts" & n), PictureBox)
     End Function
+
+    Private Sub EndPicturesBack()
+        endp1.Top += up
+        endp2.Top += up
+        endp3.Top += up
+        up = 0
+    End Sub
 
     Private Sub NamesEnabled(ByVal value As Boolean)
         For i As Integer = 1 To 67
