@@ -18,9 +18,7 @@ Public Class MainWindowTests
         Assert.True(f.st.Visible)
         Assert.False(f.sto.Visible)
         Assert.Equal("0", f.tokei.Text)
-        For i = 1 To 67
-            Assert.False(f.Controls("n" & i).Enabled)
-        Next
+        AssertNamesEnabled(f, False)
         f.Close()
     End Sub
 End Class
