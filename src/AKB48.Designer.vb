@@ -1389,6 +1389,7 @@ Partial Class AKB48
         '
         'rou2
         '
+        Me.rou2.AutoSize = True
         Me.rou2.BackColor = System.Drawing.Color.Transparent
         Me.rou2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.rou2.ForeColor = System.Drawing.Color.Navy
