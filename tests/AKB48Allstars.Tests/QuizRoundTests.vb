@@ -7,6 +7,7 @@ Public Class QuizRoundTests
         Click(f.st)
         Assert.True(f.rou1.Visible)
         Assert.Equal("1", f.rou2.Text)
+        'The number is drawn too: rou2 holds navy pixels.
         Using b As New Bitmap(f.rou2.Width, f.rou2.Height)
             f.rou2.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
             Assert.Contains(Enumerable.Range(0, b.Width * b.Height), Function(i) b.GetPixel(i Mod b.Width, i \ b.Width).ToArgb() = Color.Navy.ToArgb())
