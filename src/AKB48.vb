@@ -2,19 +2,8 @@
 Partial Public Class AKB48
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The Windows Forms designer writes every field below, and the Timer components are added to
-    ''' this container. Rename or delete fields through the designer. A Handles clause that names a
-    ''' field that no longer exists stops the project compiling.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets handlers attach through Handles clauses on these fields. Assigning a new
-    ''' PictureBox to one of them moves those handlers to the new object and unhooks them from the
-    ''' old one. Friend makes each control reachable from any code in the assembly, so changing a
-    ''' field's type can break callers outside this form.
-    ''' </summary>
     Friend WithEvents ts1 As System.Windows.Forms.PictureBox
     Friend WithEvents ts2 As System.Windows.Forms.PictureBox
     Friend WithEvents ts3 As System.Windows.Forms.PictureBox
@@ -45,11 +34,6 @@ Partial Public Class AKB48
     Friend WithEvents ts28 As System.Windows.Forms.PictureBox
     Friend WithEvents ts29 As System.Windows.Forms.PictureBox
     Friend WithEvents ts30 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' Declaration order has no effect at run time. ts60 down to ts31, and later ts67 down to ts61,
-    ''' are ordinary fields. Which control draws on top depends on the order controls are added to
-    ''' the form, not on this list.
-    ''' </summary>
     Friend WithEvents ts60 As System.Windows.Forms.PictureBox
     Friend WithEvents ts59 As System.Windows.Forms.PictureBox
     Friend WithEvents ts58 As System.Windows.Forms.PictureBox
@@ -101,9 +85,6 @@ Partial Public Class AKB48
     Friend WithEvents tna3 As System.Windows.Forms.Label
     Friend WithEvents setu As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' There are 67 buttons, n1 to n67, the same count as the ts1 to ts67 pictures above.
-    ''' </summary>
     Friend WithEvents n1 As System.Windows.Forms.Button
     Friend WithEvents n2 As System.Windows.Forms.Button
     Friend WithEvents n3 As System.Windows.Forms.Button
@@ -129,10 +110,6 @@ Partial Public Class AKB48
     Friend WithEvents b21 As System.Windows.Forms.PictureBox
     Friend WithEvents b22 As System.Windows.Forms.PictureBox
     Friend WithEvents b23 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' This is k6 of the k1 to k22 set, declared out of sequence. Its place in the list changes
-    ''' nothing.
-    ''' </summary>
     Friend WithEvents k6 As System.Windows.Forms.PictureBox
     Friend WithEvents erabu2 As System.Windows.Forms.Label
     Friend WithEvents yonde As System.Windows.Forms.Label
